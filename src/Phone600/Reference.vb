@@ -10,6 +10,25 @@ Imports System.Xml.Serialization
 
 Namespace Phone600
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.4927"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Web.Services.WebServiceBindingAttribute(Name:="PhoneBinding", [Namespace]:="http://innovaphone.com/phone")>  _
+    Partial Public Class Phone
+        Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+        
+        Public Sub New()
+            MyBase.New
+            Me.Url = Global.BigDisplay.My.MySettings.Default.BigDisplay_Phone600_Phone
+        End Sub
+        
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://innovaphone.com/phone", ResponseNamespace:="http://innovaphone.com/phone")>  _
+        Public Function SimulateKey(ByVal key As Integer) As Integer
+            Dim results() As Object = Me.Invoke("SimulateKey", New Object() {key})
+            Return CType(results(0),Integer)
+        End Function
+    End Class
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.4927"),  _
      System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _

@@ -1,0 +1,4 @@
+Public Class KebLO
+    Inherits System.Windows.Forms.Form
+
+End Class
