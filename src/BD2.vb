@@ -133,12 +133,16 @@ Public Class BD2
         For Each p In procarr
             ' Exact, case-sensitive match on the process name without extension. The first match
             ' ends the check.
-            If p.ProcessName = "innovaphone.operator" Then
-                ' Only the demo text is cleared, so other status text stays.
-                If Status.Text = "Demo-Mode" Then Status.Text = ""
-                LIfetimer = 0
-                Exit Sub
-            End If
+            Try
+                If p.ProcessName = "innovaphone.operator" Then
+                    ' Only the demo text is cleared, so other status text stays.
+                    If Status.Text = "Demo-Mode" Then Status.Text = ""
+                    LIfetimer = 0
+                    Exit Sub
+                End If
+            Catch ex As InvalidOperationException
+                ' The process ended after the list was taken, so its name can't be read: no match.
+            End Try
         Next
         LIfetimer = LIfetimer + 1
         Status.Text = "Demo-Mode"

@@ -56,6 +56,32 @@ Public Class BD2Tests
     End Sub
 
     <Fact>
+    Public Sub TimerTickGoesOnWhileOtherProcessesEnd()
+        Dim BD2 = ShownBD2()
+        Dim Running As Boolean = True
+        Dim Churn As New Threading.Thread(
+            Sub()
+                While Running
+                    Process.Start(New ProcessStartInfo("true") With {.UseShellExecute = False}).WaitForExit()
+                End While
+            End Sub)
+        Churn.IsBackground = True
+        Churn.Start()
+        Try
+            ' LIfetimer is reset before each tick, so that no tick reaches the 11th miss, which ends the process.
+            For i = 1 To 40
+                Global.BigDisplay.BD2.LIfetimer = 0
+                Raise(BD2.Timer1, "OnTick")
+                Assert.Equal(1, Global.BigDisplay.BD2.LIfetimer)
+                Assert.Equal("Demo-Mode", BD2.Status.Text)
+            Next
+        Finally
+            Running = False
+            Churn.Join()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TraceStartThenStopSwitchesTheFlagAndClearsBothCounters()
         Dim BD2 = ShownBD2()
         BD2.TraceGroup.Visible = True
