@@ -8,6 +8,11 @@ Public Class BD1
     Public Phone As New Phone600.Phone
 
     Public Sub SteuerePhone(ByVal Taste As Integer)
-        Phone.SimulateKey(Taste)
+        ' A phone that can't be reached is shown, and the program goes on.
+        Try
+            Phone.SimulateKey(Taste)
+        Catch ex As System.Net.WebException
+            MsgBox(ex.Message, , "Warning")
+        End Try
     End Sub
 End Class

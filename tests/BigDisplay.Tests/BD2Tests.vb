@@ -145,6 +145,21 @@ Public Class BD2Tests
         Finally
             Listener.Stop()
         End Try
+
+        ' A phone that can't be reached is shown in a "Warning" box, which this timer closes, and the program goes on.
+        Dim Warned As Boolean = False
+        Dim Closer As New Timer With {.Interval = 200}
+        AddHandler Closer.Tick,
+            Sub()
+                For Each Box As Form In Application.OpenForms
+                    If Box.Text = "Warning" Then Warned = True : Box.Close() : Exit For
+                Next
+            End Sub
+        Closer.Start()
+        Forms.BD1.Phone.Url = "http://127.0.0.1:" & FreePort() & "/SOAP/"
+        Forms.BD2.But4.PerformClick()
+        Closer.Stop()
+        Assert.True(Warned)
     End Sub
 
     Private Shared Function FreePort() As Integer
